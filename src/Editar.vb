@@ -73,6 +73,9 @@ Public Class Editar
             End If
         Next
         PontosBindingSource.DataSource = ATLASDataSet.Pontos
+        ' Under Mono a filter that keeps fewer points than the current position leaves the position past
+        ' the end (stale fields, and a click on the grid throws); starting from the first point avoids it.
+        PontosBindingSource.Position = 0
         ' The pattern is wrapped in % on both sides, so any part of the point code matches; empty
         ' search text gives '%%' and shows every point.
         PontosBindingSource.Filter = "ponto LIKE'%" & busca.ToString() & "%'"

@@ -59,15 +59,17 @@ Public Class EditarTests
     <InlineData("'", "W'4")>
     Public Sub BuscaMostraOsPontosCujoCodigoContemOTexto(ByVal texto As String, ByVal esperado As String)
         Using editor As ATLAS.Editar = Abrir()
+            editor.PontosBindingSource.Position = codigos.Length - 1
             editor.TextBox1.Text = texto
             Assert.Equal({esperado}, Visiveis(editor))
+            Assert.Equal(esperado, editor.PontoTextBox.Text)
             editor.TextBox1.Text = ""
             Assert.Equal(codigos, Visiveis(editor))
         End Using
     End Sub
 
     Private Shared Function Visiveis(ByVal editor As ATLAS.Editar) As String()
-        Return editor.PontosBindingSource.List.Cast(Of DataRowView)().Select(Function(linha) CStr(linha("Ponto"))).ToArray()
+        Return editor.PontosDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(linha) CStr(linha.Cells(0).Value)).ToArray()
     End Function
 
     <Fact>
