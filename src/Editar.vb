@@ -27,8 +27,8 @@ Public Class Editar
                 Me.PontosTableAdapter.Fill(Me.ATLASDataSet.Pontos)
             End If
 
-        Catch
-
+        Catch ex As Exception
+            MsgBox("Não foi possível salvar: " & ex.Message, MsgBoxStyle.Critical, "ERRO")
         End Try
 
     End Sub

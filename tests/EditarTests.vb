@@ -87,6 +87,27 @@ Public Class EditarTests
     End Sub
 
     <Fact>
+    Public Sub SalvarAvisaQuandoOBancoNaoGrava()
+        Dim titulos As New List(Of String)
+        Using editor As ATLAS.Editar = Abrir(), relogio As New Timer() With {.Interval = 200}
+            ' Answers Yes to each message box that Salvar shows, and keeps its title.
+            AddHandler relogio.Tick, Sub()
+                                         For Each aviso As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot editor).ToArray()
+                                             titulos.Add(aviso.Text)
+                                             aviso.DialogResult = DialogResult.Yes
+                                         Next
+                                     End Sub
+            relogio.Start()
+            editor.FunçãoTextBox.Focus()
+            editor.FunçãoTextBox.Text = "Nova função"
+            editor.Button1.Focus()
+            Executar("DELETE FROM Pontos WHERE Ponto = ?", "P7")
+            editor.Button1.PerformClick()
+        End Using
+        Assert.Equal({"ATENÇÃO", "ERRO"}, titulos)
+    End Sub
+
+    <Fact>
     Public Sub UpdateAllGravaLinhaNovaEApagada()
         Using editor As ATLAS.Editar = Abrir()
             Dim nova As DataRowView = CType(editor.PontosBindingSource.AddNew(), DataRowView)
