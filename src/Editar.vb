@@ -59,9 +59,9 @@ Public Class Editar
 
     End Sub
 
-    Private Sub carregaDadosPONTOS(ByVal Nome As String)
+    Private Sub carregaDadosPONTOS(ByVal Texto As String)
         Dim busca As New System.Text.StringBuilder()
-        For Each c As Char In Nome
+        For Each c As Char In Texto
             ' Brackets make [, ], * and % literal inside the LIKE pattern, so "a*b" becomes
             ' "a[*]b"; a quote is doubled to stay inside the string literal.
             If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
